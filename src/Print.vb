@@ -11,6 +11,10 @@ Public Class Print
         AddHandler lblappname.MouseDown, AddressOf pnltitlebar_MouseDown
     End Sub
 
+    Private Sub pnltitlebar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouse_cursor = New Point(-e.X, -e.Y)
+    End Sub
+
     ''' <summary>
     ''' Moves the form so the cursor keeps its grab point. mouse_cursor holds the offset added to
     ''' the screen cursor, e.g. (-20,-10) with the cursor at (500,300) puts the form at (480,290).
@@ -116,7 +120,7 @@ Public Class Print
     ''' PictureBox1's size (736x1000) is the full-page area. PictureBox1 must hold an image or
     ''' DrawImage throws.
     ''' </summary>
-    Private Sub PrintDocp1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocp1.PrintPage
+    Friend Sub PrintDocp1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocp1.PrintPage
         Dim ypos01 As Integer
         Dim xpos02 As Integer
         Dim ypos02 As Integer

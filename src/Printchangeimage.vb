@@ -17,6 +17,10 @@ Public Class Printchangeimage
 
 #Region "IDE"
 
+    Private Sub pnltitlebar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Me.mouse_cursor = New Point(-e.X, -e.Y)
+    End Sub
+
     Private Sub pnltitlebar_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnltitlebar.MouseMove, lblappname.MouseMove
 
         If e.Button <> Windows.Forms.MouseButtons.Left Then
@@ -34,7 +38,7 @@ Public Class Printchangeimage
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-
+        MsgBox(My.Application.Info.ProductName & " " & My.Application.Info.Version.ToString())
     End Sub
 
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click, picclose.Click
@@ -77,7 +81,7 @@ Public Class Printchangeimage
         Me.Opacity = 0.1
         ' Needs a selected item; the path joins the folder in lbllocation with the chosen file
         ' name.
-        Print.PictureBox1.Image = Drawing.Image.FromFile(lbllocation.Text + "\" + FileList.SelectedItem)
+        Print.PictureBox1.Image = Drawing.Image.FromFile(IO.Path.Combine(lbllocation.Text, FileList.SelectedItem))
         Print.PictureBox1.Refresh()
         ' Every slot gets the same Image instance as PictureBox1, so that box must be loaded
         ' first.

@@ -1,0 +1,28 @@
+Public Class ChangeImageTests
+    Inherits FormTest
+
+    <Fact>
+    Public Sub OkLoadsTheChosenFileIntoEveryBoxAndCancelChangesNothing()
+        Dim print As Global.EvdeNix.Print = OpenPrint(MakeFolder(New Size(40, 20), New Size(30, 60)))
+        print.LinkLabel1.Links(0).Enabled = True
+        Raise(print.LinkLabel1, "LinkClicked", New LinkLabelLinkClickedEventArgs(print.LinkLabel1.Links(0)))
+        Dim change As Global.EvdeNix.Printchangeimage = Forms.Printchangeimage
+        Assert.Equal({"a.png", "b.png"}, change.FileList.Items.Cast(Of String)())
+
+        change.FileList.SelectedIndex = 1
+        change.Button4.PerformClick()
+        Assert.True(change.IsDisposed)
+        Assert.Equal(New Size(30, 60), print.PictureBox1.Image.Size)
+        For Each box As PictureBox In {print.picfpp1, print.pic57p1, print.pic57p2, print.pic35p1, print.pic35p2, print.pic35p3, print.pic35p4}
+            Assert.Same(print.PictureBox1.Image, box.Image)
+        Next
+
+        Dim before As Image = print.PictureBox1.Image
+        change = Forms.Printchangeimage
+        change.Show()
+        change.FileList.SelectedIndex = 0
+        change.Button2.PerformClick()
+        Assert.True(change.IsDisposed)
+        Assert.Same(before, print.PictureBox1.Image)
+    End Sub
+End Class
