@@ -117,8 +117,9 @@ Public Class Print
 
     ''' <summary>
     ''' Lays out the page in PrintDocument page units. PictureBox2's size (51x49) is the margin, and
-    ''' PictureBox1's size (736x1000) is the full-page area. PictureBox1 must hold an image or
-    ''' DrawImage throws.
+    ''' PictureBox1's size (736x1000) is the full-page area; the form does not scale with its font
+    ''' (AutoScaleMode None), so Mono's wider font leaves these sizes as they are. PictureBox1 must
+    ''' hold an image or DrawImage throws.
     ''' </summary>
     Friend Sub PrintDocp1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocp1.PrintPage
         Dim ypos01 As Integer
