@@ -13,7 +13,7 @@ Public Class ChangeImageTests
         change.Button4.PerformClick()
         Assert.True(change.IsDisposed)
         Assert.Equal(New Size(30, 60), print.PictureBox1.Image.Size)
-        For Each box As PictureBox In {print.picfpp1, print.pic57p1, print.pic57p2, print.pic35p1, print.pic35p2, print.pic35p3, print.pic35p4}
+        For Each box As PictureBox In PreviewBoxes(print)
             Assert.Same(print.PictureBox1.Image, box.Image)
         Next
 

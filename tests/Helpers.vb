@@ -57,6 +57,11 @@ Public MustInherit Class FormTest
         Return Forms.Print
     End Function
 
+    ''' <summary>The Print window's preview boxes: full page, two 5x7, four 3.5x5.</summary>
+    Protected Shared Function PreviewBoxes(print As Global.EvdeNix.Print) As PictureBox()
+        Return {print.picfpp1, print.pic57p1, print.pic57p2, print.pic35p1, print.pic35p2, print.pic35p3, print.pic35p4}
+    End Function
+
     ''' <summary>Raises a control's event through its protected On... method, as a user's action does.</summary>
     Protected Shared Sub Raise(target As Control, eventName As String, e As EventArgs)
         target.GetType().GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})

@@ -13,7 +13,8 @@ Public Class MainTests
         Forms.Main.Button2.PerformClick()
         print = Forms.Print
         Assert.True(print.Visible)
-        For Each box As PictureBox In {print.PictureBox1, print.picfpp1, print.pic57p1, print.pic57p2, print.pic35p1, print.pic35p2, print.pic35p3, print.pic35p4}
+        Assert.Same(Forms.Main.pic1.Image, print.PictureBox1.Image)
+        For Each box As PictureBox In PreviewBoxes(print)
             Assert.Same(Forms.Main.pic1.Image, box.Image)
         Next
     End Sub

@@ -6,7 +6,7 @@ Public Class PrintTests
     <Fact>
     Public Sub EachLayoutShowsOnlyItsPreviewBoxes()
         Dim print As Global.EvdeNix.Print = OpenPrint(MakeFolder(New Size(40, 20)))
-        Dim boxes As PictureBox() = {print.picfpp1, print.pic57p1, print.pic57p2, print.pic35p1, print.pic35p2, print.pic35p3, print.pic35p4}
+        Dim boxes As PictureBox() = PreviewBoxes(print)
         Dim shown As Integer()() = {New Integer() {0}, New Integer() {1, 2}, New Integer() {3, 4, 5, 6}}
         For layout As Integer = 0 To 2
             print.lst1.SelectedIndex = layout
@@ -23,7 +23,7 @@ Public Class PrintTests
             Dim before As Size = print.PictureBox1.Image.Size
             Raise(label, "Click", EventArgs.Empty)
             Assert.Equal(New Size(before.Height, before.Width), print.PictureBox1.Image.Size)
-            For Each box As PictureBox In {print.picfpp1, print.pic57p1, print.pic57p2, print.pic35p1, print.pic35p2, print.pic35p3, print.pic35p4}
+            For Each box As PictureBox In PreviewBoxes(print)
                 Assert.Same(print.PictureBox1.Image, box.Image)
             Next
         Next
