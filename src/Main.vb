@@ -18,7 +18,8 @@ Public Class Main
 
     Private Sub FileList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileList.SelectedIndexChanged
         If FileList.SelectedIndex >= 0 Then
-            pic1.Image = Drawing.Image.FromFile(IO.Path.Combine(FileList.Path, FileList.SelectedItem))
+            ' A 32-bit copy: libgdiplus crashes turning a drawn 24-bit picture (JPEG, BMP) in Print.
+            pic1.Image = New Bitmap(Drawing.Image.FromFile(IO.Path.Combine(FileList.Path, FileList.SelectedItem)))
         End If
     End Sub
 

@@ -80,8 +80,8 @@ Public Class Printchangeimage
         Me.Opacity = 0.2
         Me.Opacity = 0.1
         ' Needs a selected item; the path joins the folder in lbllocation with the chosen file
-        ' name.
-        Print.PictureBox1.Image = Drawing.Image.FromFile(IO.Path.Combine(lbllocation.Text, FileList.SelectedItem))
+        ' name. A 32-bit copy, as libgdiplus crashes turning a drawn 24-bit picture (JPEG, BMP).
+        Print.PictureBox1.Image = New Bitmap(Drawing.Image.FromFile(IO.Path.Combine(lbllocation.Text, FileList.SelectedItem)))
         Print.PictureBox1.Refresh()
         ' Every slot gets the same Image instance as PictureBox1, so that box must be loaded
         ' first.

@@ -7,7 +7,7 @@ Public Class ChangeImageTests
         print.LinkLabel1.Links(0).Enabled = True
         Raise(print.LinkLabel1, "LinkClicked", New LinkLabelLinkClickedEventArgs(print.LinkLabel1.Links(0)))
         Dim change As Global.EvdeNix.Printchangeimage = Forms.Printchangeimage
-        Assert.Equal({"a.png", "b.png"}, change.FileList.Items.Cast(Of String)())
+        Assert.Equal({"a.jpg", "b.jpg"}, change.FileList.Items.Cast(Of String)())
 
         change.FileList.SelectedIndex = 1
         change.Button4.PerformClick()
@@ -16,6 +16,8 @@ Public Class ChangeImageTests
         For Each box As PictureBox In PreviewBoxes(print)
             Assert.Same(print.PictureBox1.Image, box.Image)
         Next
+        print.Refresh()
+        Raise(print.Label4, "Click", EventArgs.Empty)
 
         Dim before As Image = print.PictureBox1.Image
         change = Forms.Printchangeimage

@@ -31,16 +31,16 @@ Public MustInherit Class FormTest
         Forms.Main = Nothing
     End Sub
 
-    ''' <summary>A new folder holding a solid red picture of each size, a.png, b.png, ..., and notes.txt.</summary>
+    ''' <summary>A new folder holding a solid red 24-bit JPEG of each size, a.jpg, b.jpg, ..., and notes.txt.</summary>
     Protected Shared Function MakeFolder(ParamArray sizes As Size()) As String
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
         For i As Integer = 0 To sizes.Length - 1
-            Using picture As New Bitmap(sizes(i).Width, sizes(i).Height)
+            Using picture As New Bitmap(sizes(i).Width, sizes(i).Height, Imaging.PixelFormat.Format24bppRgb)
                 Using g As Graphics = Graphics.FromImage(picture)
                     g.Clear(Color.Red)
                 End Using
-                picture.Save(IO.Path.Combine(folder, ChrW(AscW("a"c) + i) & ".png"), Imaging.ImageFormat.Png)
+                picture.Save(IO.Path.Combine(folder, ChrW(AscW("a"c) + i) & ".jpg"), Imaging.ImageFormat.Jpeg)
             End Using
         Next
         IO.File.WriteAllText(IO.Path.Combine(folder, "notes.txt"), "not a picture")

@@ -5,7 +5,7 @@ Public Class MainTests
     Public Sub ListsPicturesShowsTheChosenOneAndOpensPrintWithIt()
         Dim folder As String = MakeFolder(New Size(40, 20), New Size(30, 60))
         Dim print As Global.EvdeNix.Print = OpenPrint(folder)
-        Assert.Equal({"a.png", "b.png"}, Forms.Main.FileList.Items.Cast(Of String)())
+        Assert.Equal({"a.jpg", "b.jpg"}, Forms.Main.FileList.Items.Cast(Of String)())
 
         Forms.Main.FileList.SelectedIndex = 1
         Assert.Equal(New Size(30, 60), Forms.Main.pic1.Image.Size)
@@ -28,6 +28,6 @@ Public Class MainTests
         Forms.Main = Nothing
         Forms.Main.Show()
         Assert.Equal(folder, Forms.Main.lblLocation.Text)
-        Assert.Equal({"a.png"}, Forms.Main.FileList.Items.Cast(Of String)())
+        Assert.Equal({"a.jpg"}, Forms.Main.FileList.Items.Cast(Of String)())
     End Sub
 End Class

@@ -20,6 +20,7 @@ Public Class PrintTests
     Public Sub RotatingByNinetyOrTwoSeventySwapsWidthAndHeightInEveryBox()
         Dim print As Global.EvdeNix.Print = OpenPrint(MakeFolder(New Size(40, 20)))
         For Each label As Label In {print.Label3, print.Label5}
+            print.Refresh()
             Dim before As Size = print.PictureBox1.Image.Size
             Raise(label, "Click", EventArgs.Empty)
             Assert.Equal(New Size(before.Height, before.Width), print.PictureBox1.Image.Size)
