@@ -19,7 +19,10 @@ Public Class Main
     Private Sub FileList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileList.SelectedIndexChanged
         If FileList.SelectedIndex >= 0 Then
             ' A 32-bit copy: libgdiplus crashes turning a drawn 24-bit picture (JPEG, BMP) in Print.
-            pic1.Image = New Bitmap(Drawing.Image.FromFile(IO.Path.Combine(FileList.Path, FileList.SelectedItem)))
+            ' The file is let go once copied.
+            Using picture As Image = Drawing.Image.FromFile(IO.Path.Combine(FileList.Path, FileList.SelectedItem))
+                pic1.Image = New Bitmap(picture)
+            End Using
         End If
     End Sub
 

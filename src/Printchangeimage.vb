@@ -80,8 +80,12 @@ Public Class Printchangeimage
         Me.Opacity = 0.2
         Me.Opacity = 0.1
         ' Needs a selected item; the path joins the folder in lbllocation with the chosen file
-        ' name. A 32-bit copy, as libgdiplus crashes turning a drawn 24-bit picture (JPEG, BMP).
-        Print.PictureBox1.Image = New Bitmap(Drawing.Image.FromFile(IO.Path.Combine(lbllocation.Text, FileList.SelectedItem)))
+        ' name. A 32-bit copy, as libgdiplus crashes turning a drawn 24-bit picture (JPEG, BMP);
+        ' the file is let go once copied.
+        Dim oldImage As Image = Print.PictureBox1.Image
+        Using picture As Image = Drawing.Image.FromFile(IO.Path.Combine(lbllocation.Text, FileList.SelectedItem))
+            Print.PictureBox1.Image = New Bitmap(picture)
+        End Using
         Print.PictureBox1.Refresh()
         ' Every slot gets the same Image instance as PictureBox1, so that box must be loaded
         ' first.
@@ -92,6 +96,8 @@ Public Class Printchangeimage
         Print.pic35p2.Image = Print.PictureBox1.Image
         Print.pic35p3.Image = Print.PictureBox1.Image
         Print.pic35p4.Image = Print.PictureBox1.Image
+        ' The picture an earlier change loaded is shown nowhere now; Main's own stays with Main.
+        If oldImage IsNot Nothing AndAlso oldImage IsNot Main.pic1.Image Then oldImage.Dispose()
         Me.Close()
     End Sub
 

@@ -26,5 +26,13 @@ Public Class ChangeImageTests
         change.Button2.PerformClick()
         Assert.True(change.IsDisposed)
         Assert.Same(before, print.PictureBox1.Image)
+
+        ' A second change releases the picture that the first one loaded, and never Main's.
+        change = Forms.Printchangeimage
+        change.Show()
+        change.FileList.SelectedIndex = 0
+        change.Button4.PerformClick()
+        Assert.Throws(Of ArgumentException)(Function() before.Width)
+        Assert.Equal(New Size(40, 20), Forms.Main.pic1.Image.Size)
     End Sub
 End Class
