@@ -60,7 +60,7 @@ Public Class Print
     ''' Index 0 is full page, 1 is two 5x7 prints and 2 is four 3.5x5 prints. With no selection (-1)
     ''' the preview visibility stays as it was.
     ''' </summary>
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst1.SelectedIndexChanged
+    Private Sub lst1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst1.SelectedIndexChanged
         If lst1.SelectedIndex = 0 Then
             picfpp1.Show()
             pic57p1.Hide()
