@@ -122,15 +122,13 @@ Public Class Print
     ''' hold an image or DrawImage throws.
     ''' </summary>
     Friend Sub PrintDocp1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocp1.PrintPage
-        Dim ypos01 As Integer
-        Dim xpos02 As Integer
-        Dim ypos02 As Integer
-        Dim xpos03 As Integer
-        Dim ypos03 As Integer
-        Dim xpos04 As Integer
-        Dim ypos04 As Integer
-        Dim xpos05 As Integer
-        Dim ypos05 As Integer
+        Dim width57 As Integer
+        Dim height57 As Integer
+        Dim secondRow57 As Integer
+        Dim width35 As Integer
+        Dim height35 As Integer
+        Dim secondColumn35 As Integer
+        Dim secondRow35 As Integer
         ' Draw the picture in the layout chosen in the listBox
         If lst1.SelectedIndex = 0 Then
             e.Graphics.DrawImage(PictureBox1.Image, PictureBox2.Width, PictureBox2.Height, PictureBox1.Width, PictureBox1.Height)
@@ -138,25 +136,23 @@ Public Class Print
         ' The two tiles are 736x500. The second starts at 500+49+24.5, which rounds to 574 when
         ' assigned to an Integer.
         If lst1.SelectedIndex = 1 Then
-            ypos01 = PictureBox1.Width
-            xpos02 = PictureBox1.Height / 2
-            e.Graphics.DrawImage(PictureBox1.Image, PictureBox2.Width, PictureBox2.Height, ypos01, xpos02)
-            ypos02 = xpos02 + PictureBox2.Height + PictureBox2.Height / 2
-            e.Graphics.DrawImage(PictureBox1.Image, PictureBox2.Width, ypos02, ypos01, xpos02)
+            width57 = PictureBox1.Width
+            height57 = PictureBox1.Height / 2
+            e.Graphics.DrawImage(PictureBox1.Image, PictureBox2.Width, PictureBox2.Height, width57, height57)
+            secondRow57 = height57 + PictureBox2.Height + PictureBox2.Height / 2
+            e.Graphics.DrawImage(PictureBox1.Image, PictureBox2.Width, secondRow57, width57, height57)
         End If
         ' The four tiles are 368x500, at (51,49), (444,49), (444,574) and (51,574). The
         ' half-margin gaps round to even when assigned to an Integer, e.g. 444.5 becomes 444.
         If lst1.SelectedIndex = 2 Then
-            xpos03 = PictureBox1.Width / 2
-            ypos03 = PictureBox1.Height / 2
-            e.Graphics.DrawImage(PictureBox1.Image, PictureBox2.Width, PictureBox2.Height, xpos03, ypos03)
-            xpos04 = PictureBox2.Width + xpos03 + PictureBox2.Width / 2
-            e.Graphics.DrawImage(PictureBox1.Image, xpos04, PictureBox2.Height, xpos03, ypos03)
-            ypos04 = ypos03 + PictureBox2.Height + PictureBox2.Height / 2
-            xpos05 = xpos03 + PictureBox2.Width + PictureBox2.Width / 2
-            e.Graphics.DrawImage(PictureBox1.Image, xpos05, ypos04, xpos03, ypos03)
-            ypos05 = ypos03 + PictureBox2.Height + PictureBox2.Height / 2
-            e.Graphics.DrawImage(PictureBox1.Image, PictureBox2.Width, ypos05, xpos03, ypos03)
+            width35 = PictureBox1.Width / 2
+            height35 = PictureBox1.Height / 2
+            e.Graphics.DrawImage(PictureBox1.Image, PictureBox2.Width, PictureBox2.Height, width35, height35)
+            secondColumn35 = PictureBox2.Width + width35 + PictureBox2.Width / 2
+            e.Graphics.DrawImage(PictureBox1.Image, secondColumn35, PictureBox2.Height, width35, height35)
+            secondRow35 = height35 + PictureBox2.Height + PictureBox2.Height / 2
+            e.Graphics.DrawImage(PictureBox1.Image, secondColumn35, secondRow35, width35, height35)
+            e.Graphics.DrawImage(PictureBox1.Image, PictureBox2.Width, secondRow35, width35, height35)
         End If
 
     End Sub
